@@ -125,7 +125,7 @@ Namespace Invoice.Transaction
         ''' checkpoint reached.
         ''' </summary>
         Public Function CreatePrint() As Object Implements Fennoren.Shopaid.Interfaces.IInvoicePrint.CreatePrint
-            Dim report As Fennoren.Web.Util4InvoicePrint.RPelvelia = Nothing
+            Dim report As RPelvelia = Nothing
             Dim HeadersXml As String
             Dim DetailsXml As String
             Dim TransactionDate As String = ""
@@ -143,7 +143,7 @@ Namespace Invoice.Transaction
                 ErrorCheck = "1"
                 Con = Helper.GetConnection
                 Con.Open()
-                report = New Fennoren.Web.Util4InvoicePrint.RPelvelia
+                report = New RPelvelia
                 ErrorCheck = "2"
                 ParamTable = New Hashtable
                 ErrorCheck = "GetCOnnection"
