@@ -111,6 +111,17 @@ Public Class PelveliaTests
         Assert.Equal("020-2712" & vbCrLf, Print(131).lblVendorPhone.Text)
     End Sub
 
+    <Theory>
+    <InlineData(151, False, "Total | 12 |  | 1260.75")>
+    <InlineData(152, True, "Total | 12 |  | 1250.25")>
+    Public Sub ExportPrintsGrandTotal(ByVal store As Integer, ByVal secondAmountMissing As Boolean, ByVal expected As String)
+        LoadNote(store, 3)
+        If secondAmountMissing Then Run("UPDATE TransactionDetail SET TotalAmount = NULL WHERE StoreCode = @p0 AND SNo = 2", store)
+        Dim file As String = IO.Path.GetTempFileName()
+        Print(store).ExportToText(file)
+        Assert.Contains(expected, IO.File.ReadAllLines(file))
+    End Sub
+
     <Fact>
     Public Sub UnknownStoreFailsAtStoreDetails()
         LoadNote(141, 3)

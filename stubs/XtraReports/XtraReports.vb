@@ -1,7 +1,9 @@
 ' Stand-in for the report library (DevExpress.XtraReports.UI), which no registry serves: the
-' report, its bands and controls with only the members that RPelvelia and Pelvelia use. The
-' data source and bindings are kept for printing; there is no layout, font or rendering.
+' report, its bands and controls with only the members that RPelvelia, Pelvelia and the example
+' use. Printing writes each label's text and each table row's cells as lines of a text file;
+' there is no layout, font, paging or rendering.
 Imports System.ComponentModel
+Imports System.IO
 Imports System.Drawing
 Imports System.Drawing.Printing
 Imports DevExpress.XtraPrinting
@@ -23,6 +25,25 @@ Namespace DevExpress.XtraReports.UI
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+
+        ''' <summary>
+        ''' Prints the report to the file: report header, page header, the detail band once for
+        ''' each row of the DataSource's DataMember table, group footer, report footer, page footer.
+        ''' </summary>
+        Public Sub ExportToText(ByVal path As String)
+            Dim rows As Integer = CType(DataSource, DataSet).Tables(DataMember).Rows.Count
+            Dim order() As Type = {GetType(ReportHeaderBand), GetType(PageHeaderBand), GetType(DetailBand),
+                                   GetType(GroupFooterBand), GetType(ReportFooterBand), GetType(PageFooterBand)}
+            Using writer As New StreamWriter(path)
+                For Each kind As Type In order
+                    For Each band As Band In Bands.Where(Function(b) b.GetType() Is kind)
+                        For row As Integer = 0 To If(kind Is GetType(DetailBand), rows - 1, 0)
+                            band.Print(writer, row)
+                        Next
+                    Next
+                Next
+            End Using
+        End Sub
     End Class
 
     Public Class XRControl
@@ -39,6 +60,25 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property DataBindings As New XRBindingCollection
         Public ReadOnly Property Controls As New List(Of XRControl)
         Public Event BeforePrint As PrintEventHandler
+
+        ''' <summary>Prepares the control, then prints the controls inside it.</summary>
+        Friend Overridable Sub Print(ByVal writer As TextWriter, ByVal row As Integer)
+            Prepare(row)
+            For Each control As XRControl In Controls
+                control.Print(writer, row)
+            Next
+        End Sub
+
+        ''' <summary>Sets each bound property from the row of its "Table.Column" path, then raises BeforePrint.</summary>
+        Friend Sub Prepare(ByVal row As Integer)
+            For Each binding As XRBinding In DataBindings
+                Dim path() As String = binding.DataMember.Split("."c)
+                Dim table As DataTable = CType(binding.DataSource, DataSet).Tables(path(0))
+                Dim value As String = If(row < table.Rows.Count, table.Rows(row)(path(1)).ToString(), "")
+                CallByName(Me, binding.PropertyName, CallType.Let, value)
+            Next
+            RaiseEvent BeforePrint(Me, New PrintEventArgs())
+        End Sub
     End Class
 
     Public Class StylePriority
@@ -71,13 +111,23 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class XRLabel
         Inherits XRControl
+
+        Friend Overrides Sub Print(ByVal writer As TextWriter, ByVal row As Integer)
+            Prepare(row)
+            writer.WriteLine(Text)
+        End Sub
     End Class
 
     Public Class XRTable
         Inherits XRControl
         Implements ISupportInitialize
 
-        Public ReadOnly Property Rows As New List(Of XRTableRow)
+        ''' <summary>The table's rows, which it holds and prints as its controls.</summary>
+        Public ReadOnly Property Rows As List(Of XRControl)
+            Get
+                Return Controls
+            End Get
+        End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -90,6 +140,18 @@ Namespace DevExpress.XtraReports.UI
         Inherits XRControl
 
         Public ReadOnly Property Cells As New List(Of XRTableCell)
+
+        ''' <summary>Prints the cells' texts side by side on one line, then the controls inside the cells.</summary>
+        Friend Overrides Sub Print(ByVal writer As TextWriter, ByVal row As Integer)
+            Prepare(row)
+            For Each cell As XRTableCell In Cells
+                cell.Prepare(row)
+            Next
+            writer.WriteLine(String.Join(" | ", Cells.Select(Function(cell) cell.Text)))
+            For Each control As XRControl In Cells.SelectMany(Function(cell) cell.Controls)
+                control.Print(writer, row)
+            Next
+        End Sub
     End Class
 
     Public Class XRTableCell
