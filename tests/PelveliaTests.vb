@@ -99,16 +99,19 @@ Public Class PelveliaTests
     <InlineData(121, "1", "Products.MarginOnSale")>
     <InlineData(122, "2", "Products.MarginOnCost")>
     <InlineData(123, "3", Nothing)>
+    <InlineData(124, "", "Products.MarginOnSale")>
     Public Sub MarginColumnFollowsMarginComputation(ByVal store As Integer, ByVal margin As String, ByVal expected As String)
         LoadNote(store, 3, "MarginComputation", margin)
         Assert.Equal(expected, Print(store).cellMargin.DataBindings.SingleOrDefault()?.DataMember)
     End Sub
 
-    <Fact>
-    Public Sub VendorPhoneFallsBackToLandLine()
-        LoadNote(131, 3)
-        Run("UPDATE Supplier SET SPMobile = NULL WHERE SupplierCode = 'S131'")
-        Assert.Equal("020-2712" & vbCrLf, Print(131).lblVendorPhone.Text)
+    <Theory>
+    <InlineData(131, Nothing)>
+    <InlineData(132, "")>
+    Public Sub VendorPhoneFallsBackToLandLine(ByVal store As Integer, ByVal mobile As String)
+        LoadNote(store, 3)
+        Run("UPDATE Supplier SET SPMobile = @p0 WHERE SupplierCode = @p1", mobile, "S" & store)
+        Assert.Equal("020-2712" & vbCrLf, Print(store).lblVendorPhone.Text)
     End Sub
 
     <Theory>
@@ -118,8 +121,11 @@ Public Class PelveliaTests
         LoadNote(store, 3)
         If secondAmountMissing Then Run("UPDATE TransactionDetail SET TotalAmount = NULL WHERE StoreCode = @p0 AND SNo = 2", store)
         Dim file As String = IO.Path.GetTempFileName()
-        Print(store).ExportToText(file)
-        Assert.Contains(expected, IO.File.ReadAllLines(file))
+        Dim report As RPelvelia = Print(store)
+        For Each copy As Integer In {1, 2}
+            report.ExportToText(file)
+            Assert.Contains(expected, IO.File.ReadAllLines(file))
+        Next
     End Sub
 
     <Fact>

@@ -259,9 +259,9 @@ Namespace Invoice.Transaction
                     sbAddress.Append("-" & objSup.SPPinCode & "." & vbCrLf).ToString()
                 End If
                 report.lblVendorAddress.Text = sbAddress.ToString
-                ' The mobile number wins whenever it is not Nothing, even if it is an empty
-                ' string. The landline is used only when the mobile is Nothing.
-                If objSup.SPMobile Is Nothing Then
+                ' The mobile number wins whenever it is set. The landline is used only when the
+                ' mobile is Nothing or an empty string.
+                If objSup.SPMobile Is Nothing OrElse objSup.SPMobile = "" Then
                     report.lblVendorPhone.Text = objSup.SPLandLine & vbCrLf
                 Else
                     report.lblVendorPhone.Text = objSup.SPMobile & vbCrLf
@@ -299,10 +299,10 @@ Namespace Invoice.Transaction
                 report.lblDiscValue.DataBindings.Add("Text", dsdet, "Products.DiscountAmt")
                 report.lblFreeStock.DataBindings.Add("Text", dsdet, "Products.FreeQty")
                 report.lblTotalAmount.DataBindings.Add("Text", dsdet, "Products.TotalAmount")
-                ' A MarginComputation value of 1 or less shows margin on sale, and 2 shows margin
-                ' on cost. Any other value leaves the margin cell unbound. The option is read
+                ' A MarginComputation value of 1 or less, or none, shows margin on sale, and 2 shows
+                ' margin on cost. Any other value leaves the margin cell unbound. The option is read
                 ' again for the second test.
-                If Web.Help.Helper.GetOptionValue4ParamKey("MarginComputation", Print_StoreCode, Con, Nothing) <= 1 Then
+                If Val(Web.Help.Helper.GetOptionValue4ParamKey("MarginComputation", Print_StoreCode, Con, Nothing)) <= 1 Then
                     report.cellMargin.DataBindings.Add("Text", dsdet, "Products.MarginOnSale")
                 ElseIf Web.Help.Helper.GetOptionValue4ParamKey("MarginComputation", Print_StoreCode, Con, Nothing) = 2 Then
                     report.cellMargin.DataBindings.Add("Text", dsdet, "Products.MarginOnCost")
