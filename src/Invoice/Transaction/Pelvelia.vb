@@ -128,17 +128,13 @@ Namespace Invoice.Transaction
             Dim report As RPelvelia = Nothing
             Dim HeadersXml As String
             Dim DetailsXml As String
-            Dim TransactionDate As String = ""
-            Dim Keys(1) As DataColumn
             Dim ClientName As String = ""
-            Dim dblGrandTotal As Double = 0
             ' This local hides the ErrorCheck field, so each checkpoint below is recorded here and
             ' reported only through the Catch block.
             Dim ErrorCheck As String = Nothing
             Dim sbAddress As System.Text.StringBuilder
             Dim objSup As Fennoren.Shopaid.Data4Sql.Supplier
             Dim objCity As Fennoren.Shopaid.Data4Sql.City
-            Dim supplierCity As String
             Try
                 ErrorCheck = "1"
                 Con = Helper.GetConnection
@@ -155,7 +151,6 @@ Namespace Invoice.Transaction
                 ParamTable.Add("gSeries", Print_TransactionSeries)
                 ParamTable.Add("gNumber", Print_TransactionNumber)
                 ParamTable.Add("SCode", Print_StoreCode)
-                Dim InvoiceNumber As String = Print_TransactionSeries & Print_TransactionNumber
                 'Header String
                 HeadersXml = InvoicePrintHelper.GetInvoiceCopyHeader4Print(Con, ParamTable)
                 ErrorCheck = "4"
@@ -232,7 +227,7 @@ Namespace Invoice.Transaction
                     strPrintType = Print_Type
                 End If
                 ErrorCheck = "11"
-                report.lblPrintType.Text = strPrintType.ToString
+                report.lblPrintType.Text = strPrintType
                 ' A fresh builder is used so that the store address is not repeated in the vendor
                 ' address.
                 sbAddress = New System.Text.StringBuilder
@@ -256,7 +251,7 @@ Namespace Invoice.Transaction
                 End If
                 ErrorCheck = "12"
                 If objSup.SPPinCode IsNot Nothing AndAlso objSup.SPPinCode <> "" Then
-                    sbAddress.Append("-" & objSup.SPPinCode & "." & vbCrLf).ToString()
+                    sbAddress.Append("-" & objSup.SPPinCode & "." & vbCrLf)
                 End If
                 report.lblVendorAddress.Text = sbAddress.ToString
                 ' The mobile number wins whenever it is set. The landline is used only when the
